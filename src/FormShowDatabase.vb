@@ -1,0 +1,31 @@
+Public Class FormShowDatabase
+
+    Private Sub TableConstantsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableConstantsBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the pending grid edit first, so Update sees it. Only
+        ' TableConstants is saved.
+        Me.Validate()
+        Me.TableConstantsBindingSource.EndEdit()
+        Me.TableConstantsTableAdapter.Update(Me.ShoppingDataSetShowDatabase.TableConstants)
+
+    End Sub
+
+    Private Sub FormShowDatabase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TableAdapterFill()
+    End Sub
+
+    Private Sub TableAdapterFill()
+        Try
+            Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
+            Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
+            Me.TableConstantsTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableConstants)
+        Catch ex As SqlClient.SqlException
+            ' These error numbers restart the whole fill with no limit or delay. ClearBeforeFill
+            ' keeps refills from duplicating rows.
+            If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
+                TableAdapterFill()
+            Else
+                MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on.")
+            End If
+        End Try
+    End Sub
+End Class

@@ -177,7 +177,7 @@ Public Class Form1
             sr2.Close() 'version 1.7.1 contact
         End If 'version 1.7.1 contact
         If Not Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt") Then 'version 1.5 contact
-            Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Welcome.htm") 'version 1.5 contact
+            OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Welcome.htm") 'version 1.5 contact
             LabelContribute.Visible = False 'version 1.5 contact
             LinkLabelContribute.Visible = False 'version 1.5 contact
         Else 'version 1.5 contact
@@ -211,7 +211,7 @@ Public Class Form1
                 RequestDonateCheck.AllowAutoRedirect = False 'version 1.7.2 check the availability of the Internet
                 ResponseDonateCheck = RequestDonateCheck.GetResponse 'version 1.7.2 check the availability of the Internet
                 If ResponseDonateCheck.StatusCode = HttpStatusCode.OK Then 'version 1.7.2 check the availability of the Internet
-                    Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Donate.htm") 'version 1.5
+                    OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Donate.htm") 'version 1.5
                 End If 'version 1.7.2 check the availability of the Internet
                 ResponseDonateCheck.Close() 'version 1.7.2 check the availability of the Internet
             Catch exc As Exception
@@ -284,7 +284,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabelContribute_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelContribute.LinkClicked
-        Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Contribute.htm")
+        OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Contribute.htm")
         subWeekTime() 'version 1.5 encourage early subweektime
     End Sub
     Private Sub subWeekTime()
@@ -325,15 +325,15 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabelUpgrade_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelUpgrade.LinkClicked
-        Process.Start("http://www.listmaker.example/Shopping_List_Predictor/upgrade.htm") 'version 1.5
+        OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/upgrade.htm") 'version 1.5
         End 'version 1.5
     End Sub
 
     Private Sub LinkLabelHomePage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelHomePage.LinkClicked
-        Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Shopping_List_Predictor.htm") 'version 1.5
+        OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Shopping_List_Predictor.htm") 'version 1.5
     End Sub
     Private Sub subReg()
-        Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Purchase.htm")
+        OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Purchase.htm")
         Me.Text = "Velritix ShoppingList Registration" 'version 1.5
         ButtonStep1.Visible = False 'version 1.5
         ButtonStep2.Visible = False 'version 1.5
@@ -370,7 +370,7 @@ Public Class Form1
             LabelReceiptNumber.Visible = False 'version 1.5
             TextBoxReceiptNumber.Visible = False 'version 1.5
             ButtonRecNum.Visible = False 'version 1.5
-            Process.Start("http://www.listmaker.example/Shopping_List_Predictor/Registration.htm")
+            OpenWebPage("http://www.listmaker.example/Shopping_List_Predictor/Registration.htm")
             Me.Text = "Shopping List Predictor"
             subLoad() 'version 1.7.1 not debugger
         Else
@@ -394,6 +394,13 @@ Public Class Form1
         TimerError.Enabled = False 'version 1.5
         FormError.Close() 'version 1.5
         TextBoxReceiptNumber.Text = "" 'version 1.5
+    End Sub
+    Private Sub OpenWebPage(ByVal Address As String)
+        Try
+            Process.Start(Address)
+        Catch excStart As System.ComponentModel.Win32Exception 'Mono 6 finds xdg-open but reports failure, so the page goes to xdg-open itself
+            Process.Start("xdg-open", Address)
+        End Try
     End Sub
     Private Sub ButtonDaysAway_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDaysAway.Click
         Dim FormDaysAway As FormDaysAway  ' 'version 1.8

@@ -10,6 +10,9 @@ Public Class FormShowDatabase
     End Sub
 
     Private Sub FormShowDatabase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' No new-row lines: under Mono they add rows by themselves and crash.
+        TableConstantsDataGridView.AllowUserToAddRows = False
+        TableFoodDataGridView.AllowUserToAddRows = False
         TableAdapterFill()
     End Sub
 

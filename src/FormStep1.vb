@@ -4,9 +4,11 @@ Public Class FormStep1
 
     'button to save data (so the buttons in BindingNavigator works well)
     Private Sub TableFoodBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableFoodBindingNavigatorSaveItem.Click
-        ' Validate pushes a pending grid cell edit into its row, so the checks below see the value
-        ' just typed.
+        ' Mono's Validate commits nothing, so the grid and the binding source end the pending cell
+        ' edit, and the checks below see the value just typed.
         Me.Validate()
+        TableFoodDataGridView.EndEdit()
+        TableFoodBindingSource.EndEdit()
         Dim itmRow As DataRow
         'for every row that's actually in the database (ie not 'deleted' row)
         For Each itmRow In Me.ShoppingDataSetStep1.TableFood.Rows
@@ -41,6 +43,8 @@ Public Class FormStep1
 
     'fill tableadapter when form loads
     Private Sub FormStep1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'no new-row line: under Mono it adds a row by itself and crashes; new foods come from Add new
+        TableFoodDataGridView.AllowUserToAddRows = False
         TableAdapterFill()
     End Sub
 
@@ -59,9 +63,8 @@ Public Class FormStep1
                 'if TotalBought is less than stock, make them equal
                 If itmRow("TotalBought") < itmRow("Stock") Then
                     ' TotalBought is never left below Stock; with Stock 2.5 and TotalBought 2,
-                    ' both become 2.5 and UsedPerDay is reset to 0.
+                    ' both become 2.5.
                     itmRow("TotalBought") = itmRow("Stock")
-                    itmRow("UsedPerDay") = 0
                 End If
             Next
         Catch ex As SqlException

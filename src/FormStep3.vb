@@ -3,8 +3,9 @@ Imports System.Data.SqlClient
 Public Class FormStep3
 
     Private Sub TableFoodBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableFoodBindingNavigatorSaveItem.Click
-        ' Commits the cell being edited before the rows are read.
+        ' Commits the cell being edited before the rows are read (Mono's Validate commits nothing).
         Me.Validate()
+        TableFoodDataGridView.EndEdit()
         For Each drv As DataRow In Me.ShoppingDataSetStep3.TableFood.Rows
             ' Fields of deleted rows cannot be read; Update removes those rows.
             If drv.RowState <> DataRowState.Deleted Then
@@ -32,6 +33,8 @@ Public Class FormStep3
     End Sub
 
     Private Sub FormStep3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' No new-row line: under Mono it adds a row by itself and crashes; new foods come from Add new.
+        TableFoodDataGridView.AllowUserToAddRows = False
         ' This line of code loads data into the 'ShoppingDataSetStep3.TableFood' table. You can move, or remove it, as needed.
         TableAdapterFill()
     End Sub

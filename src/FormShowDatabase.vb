@@ -1,9 +1,10 @@
 Public Class FormShowDatabase
 
     Private Sub TableConstantsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableConstantsBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the pending grid edit first, so Update sees it. Only
-        ' TableConstants is saved.
+        ' The grid's EndEdit (Mono's Validate commits nothing) and the binding source's EndEdit
+        ' commit the pending grid edit first, so Update sees it. Only TableConstants is saved.
         Me.Validate()
+        Me.TableConstantsDataGridView.EndEdit()
         Me.TableConstantsBindingSource.EndEdit()
         Me.TableConstantsTableAdapter.Update(Me.ShoppingDataSetShowDatabase.TableConstants)
 

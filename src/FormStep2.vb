@@ -1,8 +1,10 @@
 Public Class FormStep2
 
     Private Sub TableConstantsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TableConstantsBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push pending text box edits into the row before Update writes it.
+        ' Validate (ValidateChildren under Mono, whose Validate commits nothing) and EndEdit push
+        ' pending text box edits into the row before Update writes it.
         Me.Validate()
+        Me.ValidateChildren()
         Me.TableConstantsBindingSource.EndEdit()
         Me.TableConstantsTableAdapter.Update(Me.ShoppingDataSetStep2.TableConstants)
     End Sub

@@ -81,6 +81,13 @@ Public MustInherit Class ProgramTest
         Return message
     End Function
 
+    ' Types into a grid cell as a user would, leaving the edit pending.
+    Protected Shared Sub TypeInto(grid As DataGridView, row As Integer, column As Integer, text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+    End Sub
+
     ' Raises a control's event as a user would, through its protected On... method.
     Protected Shared Sub Raise(target As Object, onMethod As String, args As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})

@@ -31,14 +31,14 @@ Public Class JobTests
 
     <Fact>
     Public Sub Step1OpensWithStockRoundedAndTotalBoughtLiftedToStock()
-        AddFood("Eggs", 3, 0.2, 12, 20.1234567)
-        AddFood("Milk", 3, 1.1, 9, 4)
+        AddFood("Eggs", 3, 0.2, 12, 20)
+        AddFood("Milk", 3, 1.1, 9, 0.1234564)
         Dim form As New FormStep1
         form.Show()
-        Dim eggs As DataRow = form.ShoppingDataSetStep1.TableFood.Rows(0)
-        Assert.Equal(CSng(Math.Round(20.1234567, 6)), eggs("Stock"))
-        Assert.Equal(eggs("Stock"), eggs("TotalBought"))
-        Assert.Equal(9.0F, form.ShoppingDataSetStep1.TableFood.Rows(1)("TotalBought"))
+        Dim eggs As ShoppingDataSetStep1.TableFoodRow = form.ShoppingDataSetStep1.TableFood(0)
+        Dim milk As ShoppingDataSetStep1.TableFoodRow = form.ShoppingDataSetStep1.TableFood(1)
+        Assert.Equal({20.0F, 20.0F}, {eggs.Stock, eggs.TotalBought})
+        Assert.Equal({0.123456F, 9.0F}, {milk.Stock, milk.TotalBought})
     End Sub
 
     <Fact>

@@ -3,9 +3,11 @@ Imports System.Data.SqlClient
 Public Class FormStep3
 
     Private Sub TableFoodBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TableFoodBindingNavigatorSaveItem.Click
-        ' Commits the cell being edited before the rows are read (Mono's Validate commits nothing).
+        ' Commits the cell being edited and a new row before the rows are read (Mono's Validate
+        ' commits nothing).
         Me.Validate()
         TableFoodDataGridView.EndEdit()
+        TableFoodBindingSource.EndEdit()
         For Each drv As DataRow In Me.ShoppingDataSetStep3.TableFood.Rows
             ' Fields of deleted rows cannot be read; Update removes those rows.
             If drv.RowState <> DataRowState.Deleted Then

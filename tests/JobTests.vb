@@ -13,10 +13,10 @@ Public Class JobTests
         Dim form As New FormStep1
         form.Show()
         Assert.Equal(1, form.TableFoodDataGridView.Rows.Count)
+        TypeInto(form.TableFoodDataGridView, 0, 2, "5")
         form.BindingNavigatorAddNewItem.PerformClick()
         TypeInto(form.TableFoodDataGridView, 1, 0, "Bread")
         TypeInto(form.TableFoodDataGridView, 1, 2, "3")
-        TypeInto(form.TableFoodDataGridView, 0, 2, "5")
         form.TableFoodBindingNavigatorSaveItem.PerformClick()
 
         Assert.True(form.IsDisposed)
@@ -75,7 +75,6 @@ Public Class JobTests
         form.Show()
         Assert.Equal({"12", "3", "2"}, {form.TotalDaysTextBox.Text, form.DaysNextShopTextBox.Text, form.TimesPerWeekTextBox.Text})
         form.TotalDaysTextBox.Text = "14"
-        form.TimesPerWeekTextBox.Focus()
         form.TimesPerWeekTextBox.Text = "3"
         form.TableConstantsBindingNavigatorSaveItem.PerformClick()
 
@@ -92,7 +91,6 @@ Public Class JobTests
         AddFood("New", 0, 1, 3, 1)               ' added today: counts one day, 2 a day, so 8
         Dim form As New FormStep2
         form.Show()
-        form.TimesPerWeekTextBox.Text = "2"
         form.ButtonShoppingList.PerformClick()
 
         Assert.True(form.IsDisposed)
@@ -120,10 +118,10 @@ Public Class JobTests
         Dim form As New FormStep3
         form.Show()
         Assert.Equal(1, form.TableFoodDataGridView.Rows.Count)
+        TypeInto(form.TableFoodDataGridView, 0, 2, "3")
         form.BindingNavigatorAddNewItem.PerformClick()
         TypeInto(form.TableFoodDataGridView, 1, 0, "Tea")
         TypeInto(form.TableFoodDataGridView, 1, 2, "2")
-        TypeInto(form.TableFoodDataGridView, 0, 2, "3")
         form.TableFoodBindingNavigatorSaveItem.PerformClick()
 
         Assert.True(form.IsDisposed)

@@ -15,5 +15,6 @@ Public Class BackupDB
     End Sub
     Public Sub BackTableConstants()
         BackTableConstantsFile.WriteLine(My.Application.Info.DirectoryPath)
+        BackTableConstantsFile.Flush()
     End Sub
 End Class

@@ -153,7 +153,7 @@ Public Class Form1
             sr.Close() 'version 1.7.1 contact
             sr2 = New StreamReader("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableFood.txt") 'version 1.7.1 contact
             sr1 = sr2.ReadLine 'version 1.7.1 contact
-            Do Until sr1 = "EndOfFile" 'version 1.7.1 contact
+            Do Until sr1 = "EndOfFile" Or sr1 Is Nothing 'version 1.7.1 contact
                 dr2 = ShoppingDataSetForm1.TableFood.NewRow 'version 1.7.1 contact
                 dr2.Item("Food") = sr1 'version 1.7.1 contact
                 dr2.Item("DateAdded") = sr2.ReadLine 'version 1.7.1 contact
@@ -201,6 +201,7 @@ Public Class Form1
                 Exit Sub 'version 1.7.3
             End If 'version 1.7.3
         End If
+        If ShoppingDataSetForm1.TableConstants.Rows.Count = 0 Then Exit Sub 'no constants to time the donate page by
         Dim ConTmeRan As Integer 'version 1.5
         ConTmeRan = Int((62.0 / (7.0 / (ShoppingDataSetForm1.TableConstants.Rows(0)("TimesPerWeek") + 0.0))) + 1.0) 'version 1.5
         If LabelContributeTextOption.Next(ConTmeRan) = 0 And Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt") Then 'version 1.7.3
@@ -263,14 +264,14 @@ Public Class Form1
         sw.Close() 'version 1.5 contact data
     End Sub
 
-    Private Sub TableAdapterFill() 'version 1.5
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1) 'version 1.5; up to 10 attempts
         Try 'version 1.5
             TableFoodTableAdapter.Fill(ShoppingDataSetForm1.TableFood) 'version 1.5
             TableConstantsTableAdapter.Fill(ShoppingDataSetForm1.TableConstants) 'version 1.5
         Catch excError As SqlException 'version 1.5
-            If excError.Number = -2 Or excError.Number = 15372 Or excError.Number = 4064 Then 'version 1.5
+            If (excError.Number = -2 Or excError.Number = 15372 Or excError.Number = 4064) And Attempt < 10 Then 'version 1.5
                 System.Threading.Thread.Sleep(1000) 'version 1.5
-                TableAdapterFill() 'version 1.5
+                TableAdapterFill(Attempt + 1) 'version 1.5
             Else
                 If Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt") Then
                     File.Delete("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt")

@@ -43,17 +43,17 @@ Public Class FormDaysAway
     'You get timeout erros when running within IDE due to the run creating the 
     'table with and empty .mdf file to be overwritten, followed immediatly be attempting to use
     'the table. So sometime you have to wait a while before it is created. Thus the table adapter
-    'needs to be trying repteadily to add info. If it fails, then wait and try again until it succeeds
+    'needs to be trying repteadily to add info. If it fails, then wait and try again, 10 attempts in all
     ' this possibly could take too long and in the meantime the user could click OK if you are not
     'vigilant to prevent this
-    Private Sub TableAdapterFill()
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             TableFoodTableAdapter.Fill(ShoppingDataSetDaysAway.TableFood)
         Catch ex As SqlClient.SqlException
-            ' These errors retry every second with no limit on attempts.
-            If (ex.Number = -2) Or (ex.Number = 15372) Or (ex.Number = 4064) Then
+            ' These errors retry every second, up to 10 attempts in all.
+            If ((ex.Number = -2) Or (ex.Number = 15372) Or (ex.Number = 4064)) And Attempt < 10 Then
                 Threading.Thread.Sleep(1000)
-                TableAdapterFill()
+                TableAdapterFill(Attempt + 1)
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to helpdesk@mail.example.", "Problem")
             End If

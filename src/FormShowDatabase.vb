@@ -17,16 +17,16 @@ Public Class FormShowDatabase
         TableAdapterFill()
     End Sub
 
-    Private Sub TableAdapterFill()
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
             Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
             Me.TableConstantsTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableConstants)
         Catch ex As SqlClient.SqlException
-            ' These error numbers restart the whole fill with no limit or delay. ClearBeforeFill
-            ' keeps refills from duplicating rows.
-            If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
-                TableAdapterFill()
+            ' These error numbers restart the whole fill with no delay, up to 10 attempts in all.
+            ' ClearBeforeFill keeps refills from duplicating rows.
+            If (ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064) And Attempt < 10 Then
+                TableAdapterFill(Attempt + 1)
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on.")
             End If

@@ -48,8 +48,8 @@ Public Class FormStep1
         TableAdapterFill()
     End Sub
 
-    'tableadapterfill routine (calls itself if error prevents it from filling)
-    Private Sub TableAdapterFill()
+    'tableadapterfill routine (calls itself if error prevents it from filling, up to 10 attempts)
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             'fill tableadapter with data from db
             TableFoodTableAdapter.Fill(Me.ShoppingDataSetStep1.TableFood)
@@ -68,11 +68,11 @@ Public Class FormStep1
                 End If
             Next
         Catch ex As SqlException
-            ' Only these three error numbers retry, by calling this routine again; any other
-            ' number shows a message instead.
-            If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
+            ' Only these three error numbers retry, by calling this routine again, up to 10
+            ' attempts in all; any other number, or the last attempt, shows a message instead.
+            If (ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064) And Attempt < 10 Then
                 'if problems with db, run tableadapterfill() again
-                TableAdapterFill()
+                TableAdapterFill(Attempt + 1)
             Else
                 'if different problem, show a message
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to feedback@mail.example.", "Problem")

@@ -13,15 +13,15 @@ Public Class FormStep2
         TableAdapterFill()
     End Sub
 
-    Private Sub TableAdapterFill()
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetStep2.TableFood)
             Me.TableConstantsTableAdapter.Fill(Me.ShoppingDataSetStep2.TableConstants)
         Catch ex As SqlClient.SqlException
-            ' Only these three numbers retry, and the retry refills both tables from the start;
-            ' any other number shows the message and leaves the form open.
-            If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
-                TableAdapterFill()
+            ' Only these three numbers retry, up to 10 attempts in all, and the retry refills both
+            ' tables from the start; any other number shows the message and leaves the form open.
+            If (ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064) And Attempt < 10 Then
+                TableAdapterFill(Attempt + 1)
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to support@shoppinglist.example.", "Problem")
             End If

@@ -41,14 +41,14 @@ Public Class FormStep3
         TableAdapterFill()
     End Sub
 
-    Private Sub TableAdapterFill()
+    Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetStep3.TableFood)
         Catch ex As System.Data.SqlClient.SqlException
-            ' These error numbers are retried after a one-second pause, as often as they recur.
-            If ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064 Then
+            ' These error numbers are retried after a one-second pause, up to 10 attempts in all.
+            If (ex.Number = -2 Or ex.Number = 15372 Or ex.Number = 4064) And Attempt < 10 Then
                 System.Threading.Thread.Sleep(1000)
-                TableAdapterFill()
+                TableAdapterFill(Attempt + 1)
             Else
                 MessageBox.Show(ex.Message & " " & ex.Number & ". You need to Turn Off your computer and then back on. Please report this error to support@shopping.example.", "Problem")
             End If

@@ -387,7 +387,7 @@ Public Class Form1
         FormError.Text = Title 'version 1.5 errormessage
         FormError.LabelError.Text = ErrorText 'version 1.5 errormessage
         FormError.Show() 'version 1.5
-        TimerError.Interval = (Len(Title) + Len(ErrorText)) * 2 * 2 * 2 * 2 * 2 * 2 * 2 'version 1.5
+        TimerError.Interval = (Len(Title) + Len(ErrorText)) * 128 'version 1.5
         TimerError.Enabled = True 'version 1.5
     End Sub
 

@@ -67,7 +67,7 @@ Public Class FormDaysAway
         FormError.Show()
 
         ' 128 ms per character, so 50 characters stay up 6.4 seconds.
-        TimerError.Interval = (Len(Title) + Len(ErrorText)) * 2 * 2 * 2 * 2 * 2 * 2 * 2
+        TimerError.Interval = (Len(Title) + Len(ErrorText)) * 128
         TimerError.Enabled = True
     End Sub
 

@@ -15,19 +15,19 @@ Public Class FormDaysAway
         End Try
         For Each Row As DataRow In ShoppingDataSetDaysAway.TableFood.Rows
             TimeCreated = Row("DateAdded")
-            Dim DaysAbleDelta As TimeSpan = Now - TimeCreated
+            Dim DaysSinceAdded As TimeSpan = Now - TimeCreated
             ' Rows added less than a day ago count as exactly one day old.
-            If DaysAbleDelta.TotalDays < 1 Then
-                DaysAbleDelta = TimeCreated.AddDays(1) - TimeCreated
+            If DaysSinceAdded.TotalDays < 1 Then
+                DaysSinceAdded = TimeCreated.AddDays(1) - TimeCreated
             End If
             ' Only rows older than the days away change; otherwise the divisor would be zero or
             ' negative.
-            If DaysAway < DaysAbleDelta.TotalDays Then
-                Dim BoughtSinceLastUsed As Decimal = Row("TotalBought") + 0.0 - (Row("Stock") + 0.0)
+            If DaysAway < DaysSinceAdded.TotalDays Then
+                Dim UsedSinceAdded As Decimal = Row("TotalBought") + 0.0 - (Row("Stock") + 0.0)
                 ' E.g. 10 days old, 2 away, 8 used: 8 / (10 - 2) = 1 per day, so TotalBought
                 ' becomes Stock + 10.
-                Dim Dividend As Decimal = BoughtSinceLastUsed / (DaysAbleDelta.TotalDays - DaysAway)
-                Row("TotalBought") = Row("Stock") + (Dividend * DaysAbleDelta.TotalDays)
+                Dim UsedPerDay As Decimal = UsedSinceAdded / (DaysSinceAdded.TotalDays - DaysAway)
+                Row("TotalBought") = Row("Stock") + (UsedPerDay * DaysSinceAdded.TotalDays)
             End If
         Next
         Me.Validate()

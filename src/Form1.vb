@@ -20,9 +20,9 @@ Public Class Form1
     End Sub
 
     Private Sub ButtonStep3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStep3.Click
-        Dim f3n As FormStep3 'version 0.5
-        f3n = New FormStep3
-        f3n.Show()
+        Dim f3s As FormStep3 'version 0.5
+        f3s = New FormStep3
+        f3s.Show()
 
     End Sub
 
@@ -202,9 +202,9 @@ Public Class Form1
             End If 'version 1.7.3
         End If
         If ShoppingDataSetForm1.TableConstants.Rows.Count = 0 Then Exit Sub 'no constants to time the donate page by
-        Dim ConTmeRan As Integer 'version 1.5
-        ConTmeRan = Int((62.0 / (7.0 / (ShoppingDataSetForm1.TableConstants.Rows(0)("TimesPerWeek") + 0.0))) + 1.0) 'version 1.5
-        If LabelContributeTextOption.Next(ConTmeRan) = 0 And Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt") Then 'version 1.7.3
+        Dim DonateOdds As Integer 'version 1.5
+        DonateOdds = Int((62.0 / (7.0 / (ShoppingDataSetForm1.TableConstants.Rows(0)("TimesPerWeek") + 0.0))) + 1.0) 'version 1.5
+        If LabelContributeTextOption.Next(DonateOdds) = 0 And Exists("C:\Documents and Settings\" & Environment.UserName & "\Application Data\Shopping List Predictor\TableConstants.txt") Then 'version 1.7.3
             Try 'version 1.5
                 Dim RequestDonateCheck As HttpWebRequest 'version 1.7.2 check the availability of the Internet
                 Dim ResponseDonateCheck As HttpWebResponse 'version 1.7.2 check the availability of the Internet

@@ -1,6 +1,6 @@
 Public Class FormStep2ShoppingList
 
-    Private Sub FormStep2ShoppingLista_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormStep2ShoppingList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TableFoodAllTableAdapter.Fill(Me.ShoppingDataSetStep2ShoppingList.TableFoodAll)
         Me.TableConstantsTableAdapter.Fill(Me.ShoppingDataSetStep2ShoppingList.TableConstants)
         Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetStep2ShoppingList.TableFood)
@@ -12,7 +12,7 @@ Public Class FormStep2ShoppingList
         Next
         For Each Drow As DataRow In ShoppingDataSetStep2ShoppingList.TableConstants.Rows
             ' Every constants row gets the same list total.
-            Drow("TotalList") = Math.Round(CDec(TotalList), 2)
+            Drow("TotalList") = Math.Round(TotalList, 2)
         Next
 
         Me.Validate()

@@ -20,7 +20,6 @@ Public Class FormShowDatabase
     Private Sub TableAdapterFill(Optional ByVal Attempt As Integer = 1)
         Try
             Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
-            Me.TableFoodTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableFood)
             Me.TableConstantsTableAdapter.Fill(Me.ShoppingDataSetShowDatabase.TableConstants)
         Catch ex As SqlClient.SqlException
             ' These error numbers restart the whole fill with no delay, up to 10 attempts in all.
